@@ -1,0 +1,65 @@
+Partial Class frmTeamStats
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Filter1 As StatManager.Filter
+    Friend WithEvents FCSDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents FPBDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents FSBDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents StatViewBindingSource As BindingSource
+    Friend WithEvents KryptonCheckSet1 As ComponentFactory.Krypton.Toolkit.KryptonCheckSet
+    Friend WithEvents pnlCheckBoxPanel As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents btnBatting As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnFielding As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnPitching As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents pnlPitchingGridPanel As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents pnlFieldingGridPanel As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents pnlGridHolderPanel As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents pnlBattingGridPanel As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents BattingGridView As ComponentFactory.Krypton.Toolkit.KryptonDataGridView
+    Friend WithEvents ABDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents SortablePlayerNameDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents FInnStringDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents PStrikesDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents FInnOutsDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents HRDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents PGBDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents FirstNameDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents PlayerDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents TriplesDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents PIPDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents PERDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents XBDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents RDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents TBDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents FADataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents FCDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents KDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents HDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents PAppDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents PBBDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents RBIDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents PBFDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents AVGDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OBPDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DoublesDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LastNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SACDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SLGDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OBDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HBPDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FDPDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PCGDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PIPOutsDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FPODataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SinglesDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PSinglesDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PKDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn31 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PADataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FInnDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FEDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PRDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+
+End Class
