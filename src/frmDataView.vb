@@ -250,7 +250,7 @@ Public Class frmDataView
         End Get
     End Property
 
-    Public ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean
+    Public ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean Implements IChildForm.MutipleFormNameExists
         Get
             If formName = mDataView Then
                 Return True

@@ -76,7 +76,7 @@ Partial Public Class frmHitPlacementView
         End Get
     End Property
 
-    Public ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean
+    Public ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean Implements IChildForm.MutipleFormNameExists
         Get
             Return False
         End Get

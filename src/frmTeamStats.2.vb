@@ -10,7 +10,7 @@ Partial Public Class frmTeamStats
     ''' <summary>
     ''' Always returns False, whatever name is passed.
     ''' </summary>
-    Public ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean
+    Public ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean Implements IChildForm.MutipleFormNameExists
         Get
             Return False
         End Get
