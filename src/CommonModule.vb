@@ -9,6 +9,30 @@ Public Module CommonModule
     Public TeamVariables As New Hashtable
     Public mAppSettings As AppSettings = New AppSettings
 
+    ''' <summary>
+    ''' Opens the team database in COMMON_APP_PATH into DBConnection, creating it from the schema
+    ''' when it does not exist, brings it up to date and loads the team settings. A database kept
+    ''' for another sport raises WrongSportVersionException and is not opened.
+    ''' </summary>
+    Public Sub OpenTeamDatabase()
+        Dim dbFile As String = COMMON_APP_PATH & "\" & SAMPLE_DB_FILE
+        Dim isNew As Boolean = Not IO.File.Exists(dbFile)
+        IO.Directory.CreateDirectory(COMMON_APP_PATH)
+        Dim conn As New VistaDBConnection("Data Source=" & dbFile)
+        conn.Open()
+        If isNew Then
+            Call New VistaDBCommand(My.Resources.schema, conn).ExecuteNonQuery()
+        End If
+        Dim sport As String = CStr(New VistaDBCommand("Select ti_value from TEAMINFO where ti_name='Sport'", conn).ExecuteScalar())
+        conn.Close()
+        If sport <> SPORT_SHORT Then
+            Throw New WrongSportVersionException("This database is not a " & APP_NAME & " database.")
+        End If
+        UpdateDBVersion(conn)
+        DBConnection = conn
+        getTeamVariables()
+    End Sub
+
     Public Function CheckDBNullString(ByVal value As Object) As String
         If IsDBNull(value) OrElse value Is Nothing Then Return ""
         Return CStr(value)

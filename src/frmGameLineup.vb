@@ -600,7 +600,7 @@ Public Class frmGameLineup
         End Get
     End Property
 
-    Public ReadOnly Property MutipleFormNameExists(formName As String) As Boolean
+    Public ReadOnly Property MutipleFormNameExists(formName As String) As Boolean Implements IChildForm.MutipleFormNameExists
         Get
             Return False
         End Get

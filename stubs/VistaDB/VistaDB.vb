@@ -12,7 +12,7 @@ Namespace VistaDB.Provider
         Friend ReadOnly Inner As SqliteConnection
 
         Public Sub New(ByVal connectionString As String)
-            Inner = New SqliteConnection(connectionString)
+            Inner = New SqliteConnection(connectionString.Replace("\"c, IO.Path.DirectorySeparatorChar))
         End Sub
 
         Public ReadOnly Property State As ConnectionState
