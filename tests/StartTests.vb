@@ -1,0 +1,71 @@
+Imports Xunit
+Imports VistaDB.Provider
+
+Public Class StartTests
+
+    <Fact>
+    Public Sub StartCreatesTheDatabaseThenOpensItAndFillsTeamVariables()
+        Dim conn As VistaDBConnection = NewTeamDatabase()
+        Assert.True(IO.File.Exists(IO.Path.Combine(COMMON_APP_PATH, SAMPLE_DB_FILE)))
+        Assert.Equal(9, InningsPerGame())
+        DataLayerTests.AddPlayer(conn, "Eve")
+
+        TeamVariables.Clear()
+        OpenTeamDatabase()
+        Dim list As New Players(DBConnection)
+        list.GetObjects()
+        Assert.Single(list.Items)
+        Assert.Equal(9, TeamVariables("ERAInnings"))
+    End Sub
+
+    <Fact>
+    Public Sub StartRefusesADatabaseOfAnotherSport()
+        Dim conn As VistaDBConnection = NewTeamDatabase()
+        conn.Open()
+        Call New VistaDBCommand("UPDATE TEAMINFO SET ti_value = 'FB' WHERE ti_name = 'Sport'", conn).ExecuteNonQuery()
+        conn.Close()
+        DBConnection = Nothing
+        Assert.Throws(Of WrongSportVersionException)(Sub() OpenTeamDatabase())
+        Assert.Null(DBConnection)
+    End Sub
+
+    <Fact>
+    Public Sub LicenceDialogRefusesAWrongKey()
+        NewTeamDatabase()
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If Not TypeOf f Is frmLicense Then f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Dim dialog As New frmLicense
+        dialog.Show()
+        dialog.txtLicense.Text = "1234-5678"
+        dialog.btnUnlock.PerformClick()
+        closer.Stop()
+        Assert.Equal(0UL, mAppSettings.LicenseNumber)
+        Assert.True(dialog.Visible)
+        Assert.False(IO.File.Exists(IO.Path.Combine(COMMON_APP_PATH, "app.xml")))
+        dialog.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ChildFormManagerOpensOneWindowPerKind()
+        NewTeamDatabase()
+        Dim main As New Form With {.IsMdiContainer = True}
+        main.Show()
+        Dim manager As New ChildFormManager(main)
+        manager.ShowForm(New frmTeamInfo)
+        manager.ShowForm(New frmTeamInfo)
+        manager.ShowForm(New frmDataView(DataViews.FieldDataView))
+        manager.ShowForm(New frmDataView(DataViews.FieldDataView))
+        manager.ShowForm(New frmDataView(DataViews.PracticeDataView))
+        Assert.Equal(3, main.MdiChildren.Length)
+
+        main.MdiChildren(0).Close()
+        manager.ShowForm(New frmTeamInfo)
+        Assert.Equal(3, main.MdiChildren.Length)
+        main.Close()
+    End Sub
+End Class
