@@ -23,6 +23,7 @@ Public Class ChildFormManager
         End If
         ChildForm.ChildFormManager = Me
         mForms.Add(ChildForm)
+        AddHandler CType(ChildForm, Form).FormClosed, Sub() RemoveFormFromList(ChildForm)
         CType(ChildForm, Form).MdiParent = mParent
         CType(ChildForm, Form).Show()
     End Sub

@@ -56,7 +56,8 @@ Public Class GameLineups
                 inningList.Sort(New GameLineupComparerBySubOrder)
                 arrayNumber = (a - 1) * 16
                 ' Entry 0 of a slot holds only a player who bats in inning 1. Otherwise it stays
-                ' blank, and a prevPlayerID of -1 makes the next player count as a change.
+                ' blank, and with a prevPlayerID of -1 the loop starts at the first player, who
+                ' counts as a change.
                 If inningList(0).Inning = 1 Then
                     reportArray(arrayNumber) = inningList(0).PlayerName
                     reportArray(arrayNumber + 1) = inningList(0).Position
@@ -67,7 +68,7 @@ Public Class GameLineups
                     prevPlayerID = -1
                 End If
                 b = 0
-                For c As Integer = 1 To inningList.Count - 1
+                For c As Integer = If(prevPlayerID = -1, 0, 1) To inningList.Count - 1
                     ' Only a change of player counts as a substitution. At most three are kept,
                     ' and later ones are dropped.
                     If (inningList(c).PlayerID <> prevPlayerID) Then
@@ -198,6 +199,7 @@ Public Class GameLineups
     Public Sub CopyInning(ByVal inn As Integer)
 
         Dim saveInning As Integer = mCurrentInning
+        mCurrentInning = inn
         Dim oldInnList As List(Of GameLineup) = mItems.FindAll(AddressOf FindByInning)
         ' oldInnList is a separate list, so RemoveItem can take entries out of mItems during this
         ' loop. Each removal deletes the row at once, not at Update.

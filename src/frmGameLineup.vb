@@ -23,6 +23,7 @@ Public Class frmGameLineup
         If Not mGameLineups Is Nothing Then
             mGameLineups.Update()
         End If
+        mChildFormManager.RemoveFormFromList(Me)
     End Sub
 
     Private Sub frmGameLineup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -43,6 +44,9 @@ Public Class frmGameLineup
 
         getLineupGridViewPosition()
 
+    End Sub
+    Private Sub getLineupGridViewPosition()
+        mLineupGridViewPosition = LineupGridView.PointToScreen(Point.Empty)
     End Sub
     Private Sub cmbGames_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbGames.SelectedIndexChanged
 
@@ -341,7 +345,7 @@ Public Class frmGameLineup
             ' into mCurrentLineup.
             mBench = New List(Of GameLineup)
 
-            mBench.AddRange(mGameLineups.Item(mCurrentInning))
+            mBench.AddRange(mGameLineups.InningList(mCurrentInning))
 
             ' Labels are reset to their defaults before FillLineup writes the player names back.
             ' Reversing these two calls would erase the names.
@@ -498,7 +502,8 @@ Public Class frmGameLineup
             mBench.Add(gln)
             mGameLineups.RemoveItem(gln)
 
-            RefreshLineup()
+            ' The inning is read again, so the bench holds a fresh unstored entry for the player.
+            SelectInning()
         End If
     End Sub
     Private Sub BenchGridView_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles BenchGridView.DragEnter
