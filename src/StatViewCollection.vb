@@ -195,7 +195,7 @@ Public Class StatViewCollection
 #Region " members for IEnumerable "
 
    Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
-      Return Nothing
+      Return mItems.GetEnumerator()
    End Function
 
 #End Region

@@ -150,6 +150,14 @@ Public Class StatViewComparer
     ''' order inside a group and never the order of the groups.
     ''' </summary>
     Public Function Compare(ByVal x As StatView, ByVal y As StatView) As Integer Implements System.Collections.Generic.IComparer(Of StatView).Compare
+        ' Precedes only tells whether x comes before y, so the sort also needs to know whether y
+        ' comes before x.
+        If Precedes(x, y) Then Return -1
+        If Precedes(y, x) Then Return 1
+        Return 0
+    End Function
+
+    Private Function Precedes(ByVal x As StatView, ByVal y As StatView) As Boolean
 
         ' Each direction has its own Select Case. A column added to one list has to be added to
         ' the other, or that direction reaches Case Else and throws.

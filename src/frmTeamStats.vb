@@ -62,13 +62,16 @@ Partial Public Class frmTeamStats
     Friend WithEvents SBPDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents OPSDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub frmTeamStats_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private mStats As StatViewCollection
+    Private mChildFormManager As ChildFormManager
+
+    Private Sub frmTeamStats_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Takes this form off the manager's list when it closes. ChildFormManager must be set
         ' before the form closes.
         Me.mChildFormManager.RemoveFormFromList(Me)
     End Sub
 
-    Private Sub frmTeamStats_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmTeamStats_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The filter gets the database connection before ShowFilter is called.
         Filter1.DBConn = DBConnection
 
