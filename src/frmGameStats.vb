@@ -28,6 +28,18 @@ Partial Public Class frmGameStats
 
     Private mChildFormManager As ChildFormManager
 
+    ''' <summary>
+    ''' The innings of the line score, in the order of the visitor and home inning boxes.
+    ''' </summary>
+    Private Shared ReadOnly mInnings() As String = {"1", "2", "3", "4", "5", "6", "7", "8", "9", "X"}
+
+    Public Sub New()
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
 #Region "Private Methods"
     ' show the stats for the selected game ID
     Private mCurrentStat As Stat
@@ -156,9 +168,196 @@ Partial Public Class frmGameStats
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Stores the shown stat from the boxes, the reverse of ShowStat. A box that does not hold a
+    ''' number is stored as 0 (Val). Pitching figures are stored whether or not App is ticked.
+    ''' </summary>
+    Private Sub SaveStat()
+        If mCurrentStat Is Nothing Then
+            Exit Sub
+        End If
+
+        With mCurrentStat
+            .PA = Val(txtPA.Text)
+            .BB = Val(txtBB.Text)
+            .K = Val(txtK.Text)
+            .Singles = Val(txt1B.Text)
+            .Doubles = Val(txt2B.Text)
+            .Triples = Val(txt3B.Text)
+            .HR = Val(txtHR.Text)
+            .R = Val(txtR.Text)
+            .RBI = Val(txtRBI.Text)
+            .HBP = Val(txtHBP.Text)
+            .ROE = Val(txtROE.Text)
+            .FC = Val(txtFC.Text)
+            .SAC = Val(txtSAC.Text)
+            .SB = Val(txtSB.Text)
+            .CS = Val(txtCS.Text)
+            .LOB = Val(txtLOB.Text)
+            .GIDP = Val(txtGIDP.Text)
+
+            .PApp = IIf(chkPApp.Checked, 1, 0)
+            .PInningsPitched = New Inning(CInt(Val(txtPIP.Text)), CInt(Val(cmbPIP.Text)))
+            .PBF = Val(txtPBF.Text)
+            .PR = Val(txtPR.Text)
+            .PER = Val(txtPER.Text)
+            .PK = Val(txtPK.Text)
+            .PBB = Val(txtPBB.Text)
+            .P1B = Val(txtP1B.Text)
+            .P2B = Val(txtP2B.Text)
+            .P3B = Val(txtP3B.Text)
+            .PHR = Val(txtPHR.Text)
+            .PFB = Val(txtPFB.Text)
+            .PGB = Val(txtPGB.Text)
+            .PHBP = Val(txtPHBP.Text)
+            .PBalls = Val(txtPBalls.Text)
+            .PStrikes = Val(txtPStrikes.Text)
+            .PWP = Val(txtPWP.Text)
+            .PBK = Val(txtPBK.Text)
+            .PCG = IIf(chkPCG.Checked, 1, 0)
+            .PBlownSaves = IIf(chkBS.Checked, 1, 0)
+            .PWins = IIf(cmbPDecision.Text = "W", 1, 0)
+            .PLosses = IIf(cmbPDecision.Text = "L", 1, 0)
+            .PSaves = IIf(cmbPDecision.Text = "S", 1, 0)
+            .PHolds = IIf(cmbPDecision.Text = "HLD", 1, 0)
+
+            .FInningsPlayed = New Inning(CInt(Val(txtFInn.Text)), CInt(Val(cmbFInn.Text)))
+            .FPO = Val(txtFPO.Text)
+            .FA = Val(txtFA.Text)
+            .FDP = Val(txtFDP.Text)
+            .FE = Val(txtFE.Text)
+            .FPB = Val(txtFPB.Text)
+            .FSB = Val(txtFSB.Text)
+            .FCS = Val(txtFCS.Text)
+
+            ' The text form is on the absolute chart, whatever the size of the control.
+            .HitPlacementString = HitPlacementControl1.HitPlacementItems.ToString()
+            .Update()
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Fills the inning boxes and both totals from the line score of the loaded game.
+    ''' </summary>
+    Private Sub ShowGame()
+        For i As Integer = 0 To mInnings.Length - 1
+            VisitorInningBoxes()(i).Text = mCurrentGame.VisitorScore(mInnings(i))
+            HomeInningBoxes()(i).Text = mCurrentGame.HomeScore(mInnings(i))
+        Next
+        UpdateVisitorScore()
+        UpdateHomeScore()
+    End Sub
+
+    ''' <summary>
+    ''' Stores the line score of the loaded game from the inning boxes; a box that does not hold a
+    ''' number is stored as 0 (Val).
+    ''' </summary>
+    Private Sub SaveGame()
+        If mCurrentGame Is Nothing Then
+            Exit Sub
+        End If
+
+        For i As Integer = 0 To mInnings.Length - 1
+            mCurrentGame.VisitorScore(mInnings(i)) = Val(VisitorInningBoxes()(i).Text)
+            mCurrentGame.HomeScore(mInnings(i)) = Val(HomeInningBoxes()(i).Text)
+        Next
+        mCurrentGame.Update()
+    End Sub
+
+    Private Function VisitorInningBoxes() As TextBox()
+        Return New TextBox() {txtVisitor1, txtVisitor2, txtVisitor3, txtVisitor4, txtVisitor5, txtVisitor6, txtVisitor7, txtVisitor8, txtVisitor9, txtVisitorX}
+    End Function
+
+    Private Function HomeInningBoxes() As TextBox()
+        Return New TextBox() {txtHome1, txtHome2, txtHome3, txtHome4, txtHome5, txtHome6, txtHome7, txtHome8, txtHome9, txtHomeX}
+    End Function
+
+    ''' <summary>
+    ''' Sums the visitor inning boxes into lblVisitorScore; a box that does not hold a number
+    ''' counts as 0.
+    ''' </summary>
+    Private Sub UpdateVisitorScore()
+        Dim total As Integer = 0
+        For Each tempTextBox As TextBox In VisitorInningBoxes()
+            total += Val(tempTextBox.Text)
+        Next
+        lblVisitorScore.Text = total
+    End Sub
+
+    Private Sub UpdateHomeScore()
+        Dim total As Integer = 0
+        For Each tempTextBox As TextBox In HomeInningBoxes()
+            total += Val(tempTextBox.Text)
+        Next
+        lblHomeScore.Text = total
+    End Sub
 #End Region
 
 #Region "Private Events"
+    ''' <summary>
+    ''' Lists the stored games and players. Binding a list selects its first entry, so the first
+    ''' game and player are shown at once.
+    ''' </summary>
+    Private Sub frmGameStats_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowDataGridPanel(btnBatting)
+        ' the pitching boxes stay disabled until App is ticked
+        chkPApp_CheckedChanged(chkPApp, EventArgs.Empty)
+
+        Dim g As New Games(DBConnection)
+        g.GetObjects()
+        Dim gameItems As New List(Of ListItem)
+        For Each gm As Game In g.Items
+            gameItems.Add(New ListItem(gm.ID, gm.GameDate & " " & IIf(gm.HomeTeam, "vs. ", "@ ") & gm.OpponentName))
+        Next
+        cmbGame.DisplayMember = "Display"
+        cmbGame.ValueMember = "Value"
+        cmbGame.DataSource = gameItems
+
+        Dim p As New Players(DBConnection)
+        p.GetObjects()
+        cmbPlayer.DisplayMember = "Name"
+        cmbPlayer.ValueMember = "ID"
+        cmbPlayer.DataSource = p.Items
+    End Sub
+
+    ''' <summary>
+    ''' The form has no Save button: the shown stat and the game's line score are stored when the
+    ''' window closes.
+    ''' </summary>
+    Private Sub frmGameStats_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        SaveStat()
+        SaveGame()
+        If Not mChildFormManager Is Nothing Then
+            mChildFormManager.RemoveFormFromList(Me)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Stores the shown stat and the previous game's line score, then loads the chosen game and
+    ''' shows its stat for the chosen player.
+    ''' </summary>
+    Private Sub cmbGame_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbGame.SelectedIndexChanged
+        SaveStat()
+        SaveGame()
+        mCurrentStat = Nothing
+        mCurrentGame = Nothing
+        If cmbGame.SelectedIndex <> -1 Then
+            mCurrentGame = New Game(CInt(cmbGame.SelectedValue), DBConnection)
+            ShowGame()
+        End If
+        ShowStat()
+    End Sub
+
+    ''' <summary>
+    ''' Stores the shown stat, then shows the chosen player's stat for the game.
+    ''' </summary>
+    Private Sub cmbPlayer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPlayer.SelectedIndexChanged
+        SaveStat()
+        mCurrentStat = Nothing
+        ShowStat()
+    End Sub
+
     Private Sub txt3B_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt3B.TextChanged
 
     End Sub
@@ -352,7 +551,7 @@ Partial Public Class frmGameStats
     ''' Enables or disables all pitching inputs together. Both branches list the same controls, so a
     ''' pitching control added to the form has to be added to both.
     ''' </summary>
-    Private Sub chkPApp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkPApp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkPApp.CheckedChanged
         If (chkPApp.Checked) Then
             txtPIP.Enabled = True
             cmbPIP.Enabled = True
@@ -410,12 +609,12 @@ Partial Public Class frmGameStats
 
     End Sub
 
-    Private Sub btnHitPlacement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnHitPlacement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHitPlacement.Click
         ShowDataGridPanel(btnHitPlacement)
     End Sub
 
 
-    Private Sub btnAddHitPlacementItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddHitPlacementItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddHitPlacementItem.Click
         ' The button caption doubles as its state: "Add Hit" starts placing a hit and "Cancel"
         ' aborts one. The comparisons use the exact text, so changing the caption in one place but
         ' not the others ends in the error branch.
@@ -436,7 +635,7 @@ Partial Public Class frmGameStats
 
     End Sub
 
-    Private Sub HitPlacementControl1_ItemAdded1()
+    Private Sub HitPlacementControl1_ItemAdded1() Handles HitPlacementControl1.ItemAdded
         ' After a hit is placed the caption returns to "Add Hit", so the next click starts a new
         ' item rather than cancelling.
         btnAddHitPlacementItem.Text = "Add Hit"
