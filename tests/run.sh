@@ -11,7 +11,8 @@ trap 'kill $xvfb' EXIT
 sleep 1
 set +e
 log=$(mktemp)
-mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe bin/Debug/net48/Tests.dll -noappdomain "$@" | tee "$log"
+packages=$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")
+mono "$packages"xunit.runner.console/2.9.3/tools/net48/xunit.console.exe bin/Debug/net48/Tests.dll -noappdomain "$@" | tee "$log"
 rc=${PIPESTATUS[0]}
 sed -nE 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+), Skipped: ([0-9]+).*/echo "$((\1-\2-\3-\4)) passed, $((\2+\3)) failed, \4 skipped"/p' "$log" | tail -1 | bash
 exit $rc
