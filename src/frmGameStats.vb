@@ -350,10 +350,12 @@ Partial Public Class frmGameStats
     End Sub
 
     ''' <summary>
-    ''' Stores the shown stat, then shows the chosen player's stat for the game.
+    ''' Stores the shown stat and the game's line score, then shows the chosen player's stat for
+    ''' the game.
     ''' </summary>
     Private Sub cmbPlayer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPlayer.SelectedIndexChanged
         SaveStat()
+        SaveGame()
         mCurrentStat = Nothing
         ShowStat()
     End Sub
