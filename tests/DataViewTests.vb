@@ -39,7 +39,7 @@ Public Class DataViewTests
     ''' the user would; returns how many boxes were shown. Mono shows a message box as a form of
     ''' type MessageBoxForm.
     ''' </summary>
-    Private Function AnswerMessageBoxes(ByVal answer As String, ByVal action As Action) As Integer
+    Friend Shared Function AnswerMessageBoxes(ByVal answer As String, ByVal action As Action) As Integer
         Dim count As Integer = 0
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()

@@ -32,18 +32,10 @@ Public Class StartTests
     <Fact>
     Public Sub LicenceDialogRefusesAWrongKey()
         NewTeamDatabase()
-        Dim closer As New Timer With {.Interval = 200}
-        AddHandler closer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If Not TypeOf f Is frmLicense Then f.Close()
-                                    Next
-                                End Sub
-        closer.Start()
         Dim dialog As New frmLicense
         dialog.Show()
         dialog.txtLicense.Text = "1234-5678"
-        dialog.btnUnlock.PerformClick()
-        closer.Stop()
+        Assert.Equal(1, DataViewTests.AnswerMessageBoxes("OK", Sub() dialog.btnUnlock.PerformClick()))
         Assert.Equal(0UL, mAppSettings.LicenseNumber)
         Assert.True(dialog.Visible)
         Assert.False(IO.File.Exists(IO.Path.Combine(COMMON_APP_PATH, "app.xml")))
