@@ -106,6 +106,24 @@ Public Class GameLineupTests
     End Sub
 
     <Fact>
+    Public Sub RemoveInningDeletesOnlyThatInningsEntries()
+        Dim gameID As Integer
+        Dim ids = NewTeam(1, gameID)
+        Dim gls = Load(gameID)
+        Entry(gls, 2, ids(0)).BatOrder = 1
+        Entry(gls, 1, ids(0)).BatOrder = 1
+        gls.Update()
+
+        gls = Load(gameID)
+        Assert.Single(gls.InningList(1))
+        gls.RemoveInning(1)
+
+        gls = Load(gameID)
+        Assert.False(Entry(gls, 1, ids(0)).Exists)
+        Assert.True(Entry(gls, 2, ids(0)).Exists)
+    End Sub
+
+    <Fact>
     Public Sub CopyInningReplacesTheInningWithTheNearestEarlierOne()
         Dim gameID As Integer
         Dim ids = NewTeam(2, gameID)
