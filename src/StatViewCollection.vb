@@ -386,12 +386,12 @@ Public Class StatViewCollection
                   ' The result reads as the game date, then "vs. " for a home game or "@ "
                   ' otherwise, then the opponent name.
                   .Game = CStr(DR.Item("ga_Date") & " " & IIf(DR.Item("ga_hometeam") = True, "vs. ", "@ ") & DR.Item("Opponent"))
-                  .Opponent = CStr(DR.Item("Opponent"))
+                  .Opponent = CheckDBNullString(DR.Item("Opponent"))
                   .GameDate = CDate(DR.Item("ga_Date"))
                   .DisplayString = .Game
 
                Case StatViewFilter.StatViewFilterGroupBy.ByOpponent
-                  .Opponent = CStr(DR.Item("Opponent"))
+                  .Opponent = CheckDBNullString(DR.Item("Opponent"))
                   .DisplayString = .Opponent
 
                Case StatViewFilter.StatViewFilterGroupBy.ByPlayer
@@ -400,11 +400,11 @@ Public Class StatViewCollection
                   .DisplayString = .FirstName & " " & .LastName
 
                Case StatViewFilter.StatViewFilterGroupBy.BySeason
-                  .Season = CStr(DR.Item("Season"))
+                  .Season = CheckDBNullString(DR.Item("Season"))
                   .DisplayString = .Season
 
                Case StatViewFilter.StatViewFilterGroupBy.ByLocation
-                  .Location = CStr(DR.Item("Location"))
+                  .Location = CheckDBNullString(DR.Item("Location"))
                   .DisplayString = .Location
             End Select
 

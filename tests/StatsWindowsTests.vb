@@ -106,6 +106,20 @@ Public Class StatsWindowsTests
         Assert.Equal("9.0", Cell(f, "PitchingGridView", "TOTAL", "PIPString"))
         Assert.Equal("3.00", Cell(f, "PitchingGridView", "TOTAL", "PERA"))
 
+        ' the later game in a season, the earlier one in none
+        Dim season As New GameType(DBConnection)
+        season.NewGameType()
+        season.Type = "League"
+        season.Update()
+        Dim game As New Game(mGame2, DBConnection)
+        game.GameTypeID = LastID("Select max(gt_id) from GameTypes")
+        game.Update()
+        Choose(f, "cmbGroupBy", StatViewFilter.StatViewFilterGroupBy.BySeason)
+        Assert.Equal("8", Cell(f, "BattingGridView", "", "AB"))
+        Assert.Equal(".375", Cell(f, "BattingGridView", "", "AVG"))
+        Assert.Equal(".429", Cell(f, "BattingGridView", "League", "AVG"))
+        Assert.Equal(".400", Cell(f, "BattingGridView", "TOTAL", "AVG"))
+
         Choose(f, "cmbGroupBy", StatViewFilter.StatViewFilterGroupBy.ByGame)
         Assert.Equal(3, batting.Rows.Count)
         Choose(f, "cmbPlayer", mAnn)
