@@ -447,6 +447,8 @@ Public Class frmGameLineup
             End If
             BenchGridView.DataSource = Nothing
             LineupGridView.DataSource = Nothing
+            ' A new list gets a new binding, whose position cannot lie past the bench's last row.
+            mBench = New List(Of GameLineup)(mBench)
             BenchGridView.DataSource = mBench
             LineupGridView.DataSource = mCurrentLineup
             BenchGridView.Refresh()
@@ -571,7 +573,7 @@ Public Class frmGameLineup
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         ' The current inning is reloaded after CopyInning so the grids and field show the copied
         ' data.
-        If Not mGameLineups Is Nothing AndAlso mCurrentInning >= 1 Then
+        If Not mGameLineups Is Nothing AndAlso mCurrentInning > 1 Then
             mUpdateGrids = True
             mGameLineups.CopyInning(mCurrentInning)
             SelectInning()

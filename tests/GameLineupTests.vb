@@ -35,22 +35,31 @@ Public Class GameLineupTests
         Return gls.InningList(inning).Single(Function(gl) gl.PlayerID = playerID)
     End Function
 
-    <Fact>
-    Public Sub WindowStoresTheLineupDraggedForTheChosenGame()
-        Dim gameID As Integer
-        Dim ids = NewTeam(2, gameID)
-        Dim main As New Form With {.IsMdiContainer = True}
+    ''' <summary>Opens the window in a new main window, as the program does, and chooses the game.</summary>
+    Private Shared Function OpenWindow(ByRef main As Form) As frmGameLineup
+        main = New Form With {.IsMdiContainer = True}
         main.Show()
         Dim f As New frmGameLineup
         Call New ChildFormManager(main).ShowForm(f)
         CType(f.Controls.Find("cmbGames", True)(0), ComboBox).SelectedIndex = 0
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub WindowStoresTheLineupDraggedForTheChosenGame()
+        Dim gameID As Integer
+        Dim ids = NewTeam(2, gameID)
+        Dim main As Form = Nothing
+        Dim f = OpenWindow(main)
         Dim lineup = CType(f.Controls.Find("LineupGridView", True)(0), DataGridView)
         Dim bench = CType(f.Controls.Find("BenchGridView", True)(0), DataGridView)
         Assert.Equal(9, lineup.Rows.Count)
         Assert.Equal(2, bench.Rows.Count)
-        ' Drops player ids(i), taken from grid "from", on row "row" of target (or on a label) as a drag would.
+        ' Drops player ids(i), pressed in grid "from", on row "row" of target (or on a label) as a drag would.
         Dim drop = Sub(from As DataGridView, i As Integer, target As Control, row As Integer)
-                       Dim gl = from.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.DataBoundItem).First(Function(b) b.PlayerID = ids(i))
+                       Dim fromRow = from.Rows.Cast(Of DataGridViewRow).First(Function(r) r.DataBoundItem.PlayerID = ids(i))
+                       from.CurrentCell = fromRow.Cells(0)
+                       Dim gl = fromRow.DataBoundItem
                        Dim p = target.PointToScreen(If(target Is lineup, lineup.GetRowDisplayRectangle(row, False).Location + New Size(5, 5), Point.Empty))
                        Dim e As New DragEventArgs(New DataObject(gl), 0, p.X, p.Y, DragDropEffects.Move, DragDropEffects.Move)
                        GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {e})
@@ -58,6 +67,7 @@ Public Class GameLineupTests
         drop(bench, 0, lineup, 1)
         drop(bench, 1, f.Controls.Find("lblSS", True)(0), 0)
         drop(lineup, 0, bench, 0)
+        ' the last bench row
         drop(bench, 0, lineup, 0)
         Assert.Equal(1, bench.Rows.Count)
         main.Close()
@@ -65,6 +75,20 @@ Public Class GameLineupTests
         Dim gls = Load(gameID)
         Assert.Equal(1, Entry(gls, 1, ids(0)).BatOrder)
         Assert.Equal("SS", Entry(gls, 1, ids(1)).Position)
+    End Sub
+
+    <Fact>
+    Public Sub CopyPreviousInningLeavesTheFirstInningsStoredRows()
+        Dim gameID As Integer
+        Dim ids = NewTeam(1, gameID)
+        Dim gls = Load(gameID)
+        Entry(gls, 1, ids(0)).BatOrder = 1
+        gls.Update()
+        Dim main As Form = Nothing
+        Dim f = OpenWindow(main)
+        CType(f.Controls.Find("KryptonButton1", True)(0), Button).PerformClick()
+        Assert.True(Entry(Load(gameID), 1, ids(0)).Exists)
+        main.Close()
     End Sub
 
     <Fact>
