@@ -27,6 +27,12 @@ Public Class StartTests
         DBConnection = Nothing
         Assert.Throws(Of WrongSportVersionException)(Sub() OpenTeamDatabase())
         Assert.Null(DBConnection)
+
+        ' the main window's Load shows the message, then the window closes and the program ends
+        Dim main As New frmMain
+        Dim load = Sub() GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {EventArgs.Empty})
+        Assert.Equal(1, DataViewTests.AnswerMessageBoxes("OK", load))
+        Assert.True(main.IsDisposed)
     End Sub
 
     <Fact>
