@@ -35,6 +35,7 @@ Public Class Coach
   Public Sub GetCoach(ByVal CoachID As Integer)
     If mConnection.State <> ConnectionState.Open Then mConnection.Open()
     mDataAdapter = New VistaDBDataAdapter("Select * from Coaches where co_id = " & CoachID, mConnection)
+    mDataSet.Clear()
     mDataAdapter.Fill(mDataSet, "Coaches")
     mDataRow = mDataSet.Tables(0).Rows(0)
     mConnection.Close()
@@ -63,6 +64,7 @@ Public Class Coach
     mDataRow.Delete()
     Dim dRows(0) As DataRow
     dRows(0) = mDataRow
+    If mDataAdapter Is Nothing Then mDataAdapter = New VistaDBDataAdapter("Select * from Coaches where co_id = " & -1, mConnection)
     Dim mCmd As New VistaDBCommandBuilder(mDataAdapter)
     mDataAdapter.Update(dRows)
   End Sub

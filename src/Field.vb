@@ -36,6 +36,7 @@ Public Class Field
     ' The connection is always closed on exit, even if the caller had it open.
     If mConnection.State <> ConnectionState.Open Then mConnection.Open()
     mDataAdapter = New VistaDBDataAdapter("Select * from Fields where fl_id = " & FieldID, mConnection)
+    mDataSet.Clear()
     mDataAdapter.Fill(mDataSet, "Fields")
     ' Takes the first row only; if no row has this id, indexing the empty table throws.
     mDataRow = mDataSet.Tables(0).Rows(0)
@@ -70,11 +71,12 @@ Public Class Field
   End Sub
 
   Public Overrides Sub Delete()
-    ' Marking the row Deleted makes the next adapter Update send a DELETE; this relies on an
-    ' adapter set by GetField, NewField or an earlier Update.
+    ' Marking the row Deleted makes the next adapter Update send a DELETE; a row passed into the
+    ' DataRow constructor gets its adapter here, as in Update.
     mDataRow.Delete()
     Dim dRows(0) As DataRow
     dRows(0) = mDataRow
+    If mDataAdapter Is Nothing Then mDataAdapter = New VistaDBDataAdapter("Select * from Fields where fl_id = " & -1, mConnection)
     Dim mCmd As New VistaDBCommandBuilder(mDataAdapter)
     mDataAdapter.Update(dRows)
   End Sub

@@ -36,6 +36,7 @@ Public Class Game
   Public Sub GetGame(ByVal GameID As Integer)
     If mConnection.State <> ConnectionState.Open Then mConnection.Open()
     mDataAdapter = New VistaDBDataAdapter("Select * from Games where ga_id = " & GameID, mConnection)
+    mDataSet.Clear()
     mDataAdapter.Fill(mDataSet, "Games")
     mDataRow = mDataSet.Tables(0).Rows(0)
     mConnection.Close()
@@ -64,6 +65,7 @@ Public Class Game
     mDataRow.Delete()
     Dim dRows(0) As DataRow
     dRows(0) = mDataRow
+    If mDataAdapter Is Nothing Then mDataAdapter = New VistaDBDataAdapter("Select * from Games where ga_id = " & -1, mConnection)
     Dim mCmd As New VistaDBCommandBuilder(mDataAdapter)
     mDataAdapter.Update(dRows)
   End Sub

@@ -110,6 +110,7 @@ Public Class GameLineups
                 mItems.Add(gl)
             End With
         Loop
+        reader.Close()
         ' The team roster is reloaded on every call. InningList uses it to add missing players.
         mPlayers = New Players(mConnection)
         mPlayers.GetObjects()
@@ -164,6 +165,8 @@ Public Class GameLineups
                     dbComm.Parameters.AddWithValue("@position", If(.Position, ""))
                     dbComm.Parameters.AddWithValue("@batOrder", .BatOrder)
                     dbComm.ExecuteNonQuery()
+                    ' Stored now, so a later Update sends an UPDATE instead of a second INSERT.
+                    .Exists = True
                 End If
             End With
         Next
@@ -224,7 +227,10 @@ Public Class GameLineups
         dbComm.Parameters.AddWithValue("@gameID", mGameID)
         dbComm.Parameters.AddWithValue("@inning", inning)
         dbComm.ExecuteNonQuery()
+        Dim saveInning As Integer = mCurrentInning
+        mCurrentInning = inning
         mItems.RemoveAll(AddressOf FindByInning)
+        mCurrentInning = saveInning
         If wasClosed = True Then
             mConnection.Close()
         End If
@@ -274,12 +280,12 @@ Public Class GameLineups
         Dim oldInnList As List(Of GameLineup)
         Dim saveInning As Integer = Me.mCurrentInning
         ' Searches from inn - 1 up through inning 9 and stops at the first inning with entries. If
-        ' that inning is after inn, the inner loop copies nothing.
+        ' that inning is inn or after it, the inner loop copies nothing.
         For a As Integer = inn - 1 To 9
             mCurrentInning = a
             oldInnList = mItems.FindAll(AddressOf FindByInning)
             If oldInnList.Count > 0 Then
-                For b As Integer = a To inn
+                For b As Integer = a + 1 To inn
                     Me.CopyInning(oldInnList, b)
                 Next
                 Exit For

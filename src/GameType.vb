@@ -38,6 +38,7 @@ Public Class GameType
     ' throw.
     If mConnection.State <> ConnectionState.Open Then mConnection.Open()
     mDataAdapter = New VistaDBDataAdapter("Select * from GameTypes where gt_id = " & GameTypeID, mConnection)
+    mDataSet.Clear()
     mDataAdapter.Fill(mDataSet, "GameTypes")
     mDataRow = mDataSet.Tables(0).Rows(0)
     mConnection.Close()
@@ -71,6 +72,7 @@ Public Class GameType
     mDataRow.Delete()
     Dim dRows(0) As DataRow
     dRows(0) = mDataRow
+    If mDataAdapter Is Nothing Then mDataAdapter = New VistaDBDataAdapter("Select * from GameTypes where gt_id = " & -1, mConnection)
     Dim mCmd As New VistaDBCommandBuilder(mDataAdapter)
     mDataAdapter.Update(dRows)
   End Sub

@@ -174,6 +174,7 @@ Public Class HitPlacementControl
                     penGround.Color = Color.Blue
                     pic.DrawLine(penGround, middleX, middleY, hpi.X, hpi.Y)
                 End If
+                penGround.Dispose()
 
             Next
 
@@ -200,6 +201,8 @@ Public Class HitPlacementControl
                 pic.DrawLine(penGround, middleX, middleY, hpi.X, hpi.Y)
             End If
         Next
+        penGround.Dispose()
+        pic.Dispose()
         ' A new bitmap is created on each call and handed to the caller.
         Return b
     End Function
@@ -211,6 +214,8 @@ Public Class HitPlacementControl
         Dim p As Pen = New Pen(Color.Black, 3)
         g.FillEllipse(b, New Rectangle(x - 9, y - 9, 18, 18))
         g.DrawEllipse(p, New Rectangle(x - 9, y - 9, 18, 18))
+        b.Dispose()
+        p.Dispose()
     End Sub
 
     Private Sub HitPlacementControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

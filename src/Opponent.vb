@@ -40,6 +40,7 @@ Public Class Opponent
     ' The connection is always closed on exit; if no row has this id, Rows(0) throws.
     If mConnection.State <> ConnectionState.Open Then mConnection.Open()
     mDataAdapter = New VistaDBDataAdapter("Select * from Opponents where op_id = " & OpponentID, mConnection)
+    mDataSet.Clear()
     mDataAdapter.Fill(mDataSet, "Opponents")
     mDataRow = mDataSet.Tables(0).Rows(0)
     mConnection.Close()
@@ -71,10 +72,11 @@ Public Class Opponent
   End Sub
 
   Public Overrides Sub Delete()
-    ' Delete needs an adapter already set by GetOpponent, NewOpponent or Update.
+    ' A row from the DataRow constructor gets its adapter here, as in Update.
     mDataRow.Delete()
     Dim dRows(0) As DataRow
     dRows(0) = mDataRow
+    If mDataAdapter Is Nothing Then mDataAdapter = New VistaDBDataAdapter("Select * from Opponents where op_id = " & -1, mConnection)
     Dim mCmd As New VistaDBCommandBuilder(mDataAdapter)
     mDataAdapter.Update(dRows)
   End Sub

@@ -287,6 +287,7 @@ Public Class Player
         End If
 
         mDataAdapter = New VistaDB.Provider.VistaDBDataAdapter("Select * from Players where pl_id = " & PlayerID, mConnection)
+        mDataSet.Clear()
         mDataAdapter.Fill(mDataSet, "Players")
 
         ' This assumes a player with this id exists. With no match there is no row 0, and this
@@ -347,6 +348,9 @@ Public Class Player
         mDataRow.Delete()
         Dim aList(0) As DataRow
         aList(0) = mDataRow
+        If mDataAdapter Is Nothing Then
+            mDataAdapter = New VistaDB.Provider.VistaDBDataAdapter("Select * from Players where pl_id = " & -1, mConnection)
+        End If
         cb = New VistaDB.Provider.VistaDBCommandBuilder(mDataAdapter)
         mDataAdapter.Update(aList)
 

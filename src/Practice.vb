@@ -36,6 +36,7 @@ Public Class Practice
   Public Sub GetPractice(ByVal PracticeID As Integer)
     If mConnection.State <> ConnectionState.Open Then mConnection.Open()
     mDataAdapter = New VistaDBDataAdapter("Select * from Practices where pr_id = " & PracticeID, mConnection)
+    mDataSet.Clear()
     mDataAdapter.Fill(mDataSet, "Practices")
     mDataRow = mDataSet.Tables(0).Rows(0)
     mConnection.Close()
@@ -64,6 +65,7 @@ Public Class Practice
     mDataRow.Delete()
     Dim dRows(0) As DataRow
     dRows(0) = mDataRow
+    If mDataAdapter Is Nothing Then mDataAdapter = New VistaDBDataAdapter("Select * from Practices where pr_id = " & -1, mConnection)
     Dim mCmd As New VistaDBCommandBuilder(mDataAdapter)
     mDataAdapter.Update(dRows)
   End Sub

@@ -66,6 +66,7 @@ Public Class Stat
         ' The adapter is kept because Update builds its insert, update and delete commands from
         ' this SELECT.
         mDataAdapter = New VistaDB.Provider.VistaDBDataAdapter("Select * from Stats where st_id = " & StatID, mConnection)
+        mDataSet.Clear()
         mDataAdapter.Fill(mDataSet, "Stats")
         ' Throws if no row has this st_id, because Rows(0) does not exist.
         mDataRow = mDataSet.Tables(0).Rows(0)
@@ -75,6 +76,7 @@ Public Class Stat
     Public Sub GetStat(ByVal GameID As Integer, ByVal PlayerID As Integer)
         If mConnection.State <> ConnectionState.Open Then mConnection.Open()
         mDataAdapter = New VistaDB.Provider.VistaDBDataAdapter("Select * from Stats where st_game_id = " & GameID & " and st_player_id = " & PlayerID, mConnection)
+        mDataSet.Clear()
         mDataAdapter.Fill(mDataSet, "Stats")
         ' When there is no stat yet for this game and player, a detached row is prepared with both
         ' keys set. It joins the table only in Update.
@@ -140,6 +142,7 @@ Public Class Stat
         mDataRow.Delete()
         Dim dRows(0) As DataRow
         dRows(0) = mDataRow
+        If mDataAdapter Is Nothing Then mDataAdapter = New VistaDB.Provider.VistaDBDataAdapter("Select * from Stats where st_id = " & -1, mConnection)
         ' Creating the builder on the adapter lets it supply the DELETE command during Update,
         ' even though cb is not used after this.
         Dim cb As New VistaDB.Provider.VistaDBCommandBuilder(mDataAdapter)

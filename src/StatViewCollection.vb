@@ -54,7 +54,7 @@ Public Class StatViewCollection
 
    Public ReadOnly Property IsSorted() As Boolean Implements System.ComponentModel.IBindingList.IsSorted
       Get
-         Return mSortProperty Is Nothing
+         Return mSortProperty IsNot Nothing
 
       End Get
    End Property
@@ -79,7 +79,10 @@ Public Class StatViewCollection
 
    Public Sub ApplySort(ByVal prop As System.ComponentModel.PropertyDescriptor, ByVal direction As System.ComponentModel.ListSortDirection) Implements System.ComponentModel.IBindingList.ApplySort
 
+      mSortProperty = prop
+      mListDirection = direction
       mItems.Sort(New StatViewComparer(prop.Name, direction))
+      RaiseEvent ListChanged(Me, New ListChangedEventArgs(ListChangedType.Reset, -1))
 
    End Sub
 

@@ -331,7 +331,7 @@ Public Class StatViewComparer
                         End If
 
                     ' The PIPString column compares by the PIP member, not by its text.
-                    Case "PIPString"
+                    Case "PIPString", "PIP"
                         If x.PIP < y.PIP Then
                             Return True
                         End If
@@ -439,7 +439,7 @@ Public Class StatViewComparer
                         End If
 
                     ' The FInnString column compares by the FInn member, not by its text.
-                    Case "FInnString"
+                    Case "FInnString", "FInn"
                         If x.FInn < y.FInn Then
                             Return True
                         End If
@@ -521,6 +521,28 @@ Public Class StatViewComparer
                         End If
                     Case "PlayerName"
                         If x.SortablePlayerName > y.SortablePlayerName Then
+                            Return True
+                        End If
+                    Case "Game"
+                        If x.GameDate = y.GameDate Then
+                            If x.Opponent > y.Opponent Then
+                                Return True
+                            End If
+                        Else
+                            If x.GameDate > y.GameDate Then
+                                Return True
+                            End If
+                        End If
+                    Case "Season"
+                        If x.Season > y.Season Then
+                            Return True
+                        End If
+                    Case "Location"
+                        If x.Location > y.Location Then
+                            Return True
+                        End If
+                    Case "Opponent"
+                        If x.Opponent > y.Opponent Then
                             Return True
                         End If
 

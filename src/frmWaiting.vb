@@ -16,21 +16,25 @@ Public Class frmWaiting
     End Sub
 
     ''' <summary>
-    ''' Runs methodToCall on its own thread and blocks the UI thread at Join until it returns.
+    ''' Runs methodToCall on its own thread, which sets mReadyToStop when it returns, so the form
+    ''' stays responsive while it works.
     ''' </summary>
     Private Sub frmWaiting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim thread2 As New System.Threading.Thread(AddressOf UpdateProgressBarValue)
         thread2.Start()
-        Dim t As New Thread(m_MethodToCall)
+        Dim t As New Thread(Sub()
+                                m_MethodToCall()
+                                mReadyToStop = True
+                            End Sub)
         t.Start()
-        t.Join()
-        mReadyToStop = True
     End Sub
     Private Sub UpdateProgressBarValue()
-        While (mReadyToStop)
-            pbProgressBar.Value += 20
+        ' The bar and the form belong to the UI thread, so they are changed through Invoke. The bar
+        ' starts again from 0 after it is full.
+        While (Not mReadyToStop)
+            Invoke(Sub() pbProgressBar.Value = (pbProgressBar.Value + 20) Mod 120)
             Thread.Sleep(250)
         End While
-        Close()
+        Invoke(New MethodInvoker(AddressOf Close))
     End Sub
 End Class

@@ -78,8 +78,38 @@ Public Class DataLayerTests
 
         st = New Stat(gameID, playerID, conn)
         Assert.Equal(5, st.PA)
+        ' the same object reads another game's stat, then this one again
+        Dim other As Integer = AddGame(conn, #4/8/2026#)
+        AddStat(conn, other, playerID, 3, 0, 0, 0, 0)
+        st.GetStat(other, playerID)
+        Assert.Equal(3, st.PA)
+        st.GetStat(gameID, playerID)
         st.Delete()
         Assert.Equal(0, New Stat(gameID, playerID, conn).PA)
+    End Sub
+
+    <Fact>
+    Public Sub RecordsWrappedFromListRowsAreDeleted()
+        Dim conn As VistaDBConnection = NewTeamDatabase()
+        AddStat(conn, AddGame(conn, #4/1/2026#), AddPlayer(conn, "Ed"), 4, 1, 0, 0, 0)
+        Dim fl As New Field(conn)
+        fl.NewField()
+        fl.Update()
+        Dim gt As New GameType(conn)
+        gt.NewGameType()
+        gt.Update()
+        For Each list As AppObjects In New AppObjects() {New Fields(conn), New GameTypes(conn), New Players(conn), New Games(conn)}
+            list.GetObjects()
+            CType(list.Items(0), AppObject).Delete()
+            list.GetObjects()
+            Assert.Empty(list.Items)
+        Next
+        Dim ds As New DataSet
+        conn.Open()
+        Call New VistaDBDataAdapter("Select * from Stats", conn).Fill(ds, "Stats")
+        conn.Close()
+        Call New Stat(ds.Tables(0).Rows(0), conn).Delete()
+        Assert.Equal(0L, Scalar(conn, "Select count(*) from Stats"))
     End Sub
 
     <Fact>

@@ -116,6 +116,7 @@ Public Class GameLineupTests
         Entry(gls, 1, ids(0)).BatOrder = 1
         Entry(gls, 1, ids(1)).Position = "C"
         gls.Update()
+        gls.Update()
 
         gls = Load(gameID)
         Assert.Equal(2, gls.InningList(1).Where(Function(gl) gl.Exists).Count)
@@ -140,11 +141,12 @@ Public Class GameLineupTests
 
         gls = Load(gameID)
         Assert.Single(gls.InningList(1))
+        Assert.Single(gls.InningList(2))
         gls.RemoveInning(1)
-
-        gls = Load(gameID)
-        Assert.False(Entry(gls, 1, ids(0)).Exists)
-        Assert.True(Entry(gls, 2, ids(0)).Exists)
+        For Each g As GameLineups In {gls, Load(gameID)}
+            Assert.False(Entry(g, 1, ids(0)).Exists)
+            Assert.True(Entry(g, 2, ids(0)).Exists)
+        Next
     End Sub
 
     <Fact>
@@ -167,6 +169,13 @@ Public Class GameLineupTests
             Assert.Equal("P", Entry(gls, inning, ids(0)).Position)
             Assert.False(Entry(gls, inning, ids(1)).Exists)
         Next
+
+        ' forward from inning 4: inning 3 goes into 4 and stays once in 3
+        gls.CopyInningForward(4)
+        gls.Update()
+        gls = Load(gameID)
+        Assert.Single(gls.InningList(3), Function(gl) gl.Exists)
+        Assert.Equal(1, Entry(gls, 4, ids(0)).BatOrder)
     End Sub
 
     <Fact>

@@ -49,6 +49,27 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub WaitingFormStaysResponsiveAndClosesWhenTheWorkIsDone()
+        Dim done As Boolean = False
+        Dim f As New frmWaiting(Sub()
+                                    Threading.Thread.Sleep(2000)
+                                    done = True
+                                End Sub, "Collecting", "Please wait")
+        Assert.False(done)
+        Dim bar As ProgressBar = CType(f.Controls.Find("pbProgressBar", True)(0), ProgressBar)
+        Dim highest As Integer = 0
+        Dim clock As Stopwatch = Stopwatch.StartNew()
+        Do While Not f.IsDisposed AndAlso clock.ElapsedMilliseconds < 10000
+            Application.DoEvents()
+            highest = Math.Max(highest, bar.Value)
+            Threading.Thread.Sleep(10)
+        Loop
+        Assert.True(f.IsDisposed)
+        Assert.True(done)
+        Assert.Equal(100, highest)
+    End Sub
+
+    <Fact>
     Public Sub ChildFormManagerOpensOneWindowPerKind()
         NewTeamDatabase()
         Dim main As New Form With {.IsMdiContainer = True}

@@ -105,6 +105,12 @@ Public Class StatsWindowsTests
         Assert.Equal("5.40", Cell(f, "PitchingGridView", "Ann Adams", "PERA"))
         Assert.Equal("9.0", Cell(f, "PitchingGridView", "TOTAL", "PIPString"))
         Assert.Equal("3.00", Cell(f, "PitchingGridView", "TOTAL", "PERA"))
+        ' a click on the AVG header sorts the rows through the list, which keeps the sort
+        batting.Sort(batting.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "AVG"), ComponentModel.ListSortDirection.Descending)
+        Dim sorted As StatViewCollection = CType(batting.DataSource, StatViewCollection)
+        Assert.True(sorted.IsSorted)
+        Assert.Equal(ComponentModel.ListSortDirection.Descending, sorted.SortDirection)
+        Assert.Equal("Bob Baker", batting.Rows(0).Cells(0).Value)
 
         ' the later game in a season, the earlier one in none
         Dim season As New GameType(DBConnection)
@@ -235,14 +241,17 @@ Public Class StatsWindowsTests
         AddTwoPlayersInTwoGames()
         Dim svf As New StatViewFilter()
         svf.GroupBy = StatViewFilter.StatViewFilterGroupBy.ByPlayer
-        svf.SortString = "AVG"
-        For Each ascending As Boolean In New Boolean() {True, False}
-            svf.SortAscending = ascending
-            Dim stats As New StatViewCollection(DBConnection)
-            stats.ShowTotalRow = True
-            stats.GetStats(svf)
-            Dim order As String() = (From sv As StatView In stats.StatItems Select sv.DisplayString).ToArray()
-            Assert.Equal(If(ascending, New String() {"Ann Adams", "Bob Baker", "TOTAL"}, New String() {"Bob Baker", "Ann Adams", "TOTAL"}), order)
+        ' Ann bats worse and pitched more innings
+        For Each sortBy As String In New String() {"AVG", "PIP"}
+            svf.SortString = sortBy
+            For Each ascending As Boolean In New Boolean() {True, False}
+                svf.SortAscending = ascending
+                Dim stats As New StatViewCollection(DBConnection)
+                stats.ShowTotalRow = True
+                stats.GetStats(svf)
+                Dim order As String() = (From sv As StatView In stats.StatItems Select sv.DisplayString).ToArray()
+                Assert.Equal(If(ascending = (sortBy = "AVG"), New String() {"Ann Adams", "Bob Baker", "TOTAL"}, New String() {"Bob Baker", "Ann Adams", "TOTAL"}), order)
+            Next
         Next
     End Sub
 
@@ -251,15 +260,18 @@ Public Class StatsWindowsTests
         AddTwoPlayersInTwoGames()
         Dim svf As New StatViewFilter()
         svf.GroupBy = StatViewFilter.StatViewFilterGroupBy.ByGame
-        svf.SortString = "-1"
-        For Each ascending As Boolean In New Boolean() {True, False}
-            svf.SortAscending = ascending
-            Dim stats As New StatViewCollection(DBConnection)
-            stats.ShowTotalRow = True
-            stats.GetStats(svf)
-            Dim order As Date() = (From sv As StatView In stats.StatItems Take 2 Select sv.GameDate.Date).ToArray()
-            Assert.Equal(If(ascending, New Date() {#5/1/2024#, #5/8/2024#}, New Date() {#5/8/2024#, #5/1/2024#}), order)
-            Assert.Equal("TOTAL", stats.StatItems(2).DisplayString)
+        ' "Game" names the grouping field's column itself
+        For Each sortBy As String In New String() {"-1", "Game"}
+            svf.SortString = sortBy
+            For Each ascending As Boolean In New Boolean() {True, False}
+                svf.SortAscending = ascending
+                Dim stats As New StatViewCollection(DBConnection)
+                stats.ShowTotalRow = True
+                stats.GetStats(svf)
+                Dim order As Date() = (From sv As StatView In stats.StatItems Take 2 Select sv.GameDate.Date).ToArray()
+                Assert.Equal(If(ascending, New Date() {#5/1/2024#, #5/8/2024#}, New Date() {#5/8/2024#, #5/1/2024#}), order)
+                Assert.Equal("TOTAL", stats.StatItems(2).DisplayString)
+            Next
         Next
     End Sub
 End Class
