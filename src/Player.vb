@@ -266,7 +266,7 @@ Public Class Player
     End Sub
 
     ''' <summary>
-    ''' This sets no DataSet or adapter. Update creates an adapter when none exists.
+    ''' This sets no DataSet or adapter. Update and Delete create an adapter when none exists.
     ''' </summary>
     Public Sub New(ByVal dRow As DataRow, ByVal conn As VistaDB.Provider.VistaDBConnection)
         mConnection = conn
