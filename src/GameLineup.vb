@@ -94,7 +94,7 @@ Public Class GameLineup
     ''' Copies every field but marks the copy as not yet stored, so Update inserts it as a new row
     ''' instead of updating the source row.
     ''' </summary>
-    Public Overloads Sub CopyForm(ByVal gl As GameLineup)
+    Public Overloads Sub CopyFrom(ByVal gl As GameLineup)
         With gl
             Me.BatOrder = .BatOrder
             Me.Exists = False

@@ -302,7 +302,7 @@ Public Class GameLineups
             ' are stored on the next Update.
             If oldGl.BatOrder > 0 OrElse oldGl.Position <> "" Then
                 newGl = New GameLineup
-                newGl.CopyForm(oldGl)
+                newGl.CopyFrom(oldGl)
                 newGl.Inning = newInn
                 mItems.Add(newGl)
             End If
