@@ -25,7 +25,7 @@ Public Class FontDPIAdjuster
     ''' <summary>
     ''' Writes the same field as the Enabled setter.
     ''' </summary>
-    Public Sub iGetFontAdjustmentValue(ByVal enabled As Boolean)
+    Public Sub SetEnabled(ByVal enabled As Boolean)
         mEnabled = enabled
     End Sub
 

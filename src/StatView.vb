@@ -767,7 +767,7 @@ Public Class StatView
   ''' Fielding counterpart of SetPIP: it stores (Inns * 3) + Outs. An Outs value above 2 rolls into
   ''' extra innings when read back.
   ''' </summary>
-  Public Sub SaveFinn(ByVal Inns As UInt32, ByVal Outs As UInt32)
+  Public Sub SetFInn(ByVal Inns As UInt32, ByVal Outs As UInt32)
     mFInn = (Inns * 3) + Outs
   End Sub
   Public Property FTC() As UInt32
