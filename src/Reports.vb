@@ -7,12 +7,10 @@ Public Class Reports
     ''' and malformed XML makes Deserialize throw.
     ''' </summary>
     Public Shared Function GetReports() As Reports
-        Dim AxSerializer As New XmlSerializer(GetType(Reports))
+        Dim Serializer As New XmlSerializer(GetType(Reports))
 
         Dim Reader As New XmlTextReader(My.Resources.Reports, XmlNodeType.Document, Nothing)
-        Dim AxTemp As Reports = CType(AxSerializer.Deserialize(Reader), Reports)
-
-        Return AxTemp
+        Return CType(Serializer.Deserialize(Reader), Reports)
     End Function
 
     Public Sub New()
