@@ -99,10 +99,7 @@ Public Class HitPlacementControl
             If (foundItem Is Nothing) Then
                 Return
             End If
-            Dim playerName As String = foundItem.PlayerName
-            If (Not foundItem Is Nothing) Then
-                ToolTip1.Show(playerName, Me, New Point(e.X + 10, e.Y), 3000)
-            End If
+            ToolTip1.Show(foundItem.PlayerName, Me, New Point(e.X + 10, e.Y), 3000)
         End If
 
     End Sub
@@ -127,7 +124,6 @@ Public Class HitPlacementControl
         Dim d1 As Integer
         Dim d2 As Integer
         Dim tempHPI As HitPlacementItem
-        Dim time As Int64 = Now.Ticks
         If (mHitPlacementItems.Items.Count = 0) Then
             Return Nothing
         End If
@@ -164,17 +160,17 @@ Public Class HitPlacementControl
                 End If
             Next
         ElseIf (mDisplayType = HitPlacementDisplayType.ViewOnlyLines) Then
-            Dim penGround As Pen
+            Dim linePen As Pen
             For Each hpi As HitPlacementItem In mHitPlacementItems.Items
-                penGround = New Pen(Color.Red, 2)
+                linePen = New Pen(Color.Red, 2)
                 If (hpi.Type = HitPlacementItem.HitPlacementType.GroundBall) Then
-                    penGround.Color = Color.Red
-                    pic.DrawLine(penGround, middleX, middleY, hpi.X, hpi.Y)
+                    linePen.Color = Color.Red
+                    pic.DrawLine(linePen, middleX, middleY, hpi.X, hpi.Y)
                 Else
-                    penGround.Color = Color.Blue
-                    pic.DrawLine(penGround, middleX, middleY, hpi.X, hpi.Y)
+                    linePen.Color = Color.Blue
+                    pic.DrawLine(linePen, middleX, middleY, hpi.X, hpi.Y)
                 End If
-                penGround.Dispose()
+                linePen.Dispose()
 
             Next
 
@@ -191,17 +187,17 @@ Public Class HitPlacementControl
         Dim middleX As Single = 507
         Dim middleY As Single = 862
         mHitPlacementItems.SetValuesAbsoluteToActual(New Size(1000, 1000))
-        Dim penGround As Pen = New Pen(Color.Red, 4)
+        Dim linePen As Pen = New Pen(Color.Red, 4)
         For Each hpi As HitPlacementItem In mHitPlacementItems.Items
             If (hpi.Type = HitPlacementItem.HitPlacementType.GroundBall) Then
-                penGround.Color = Color.Red
-                pic.DrawLine(penGround, middleX, middleY, hpi.X, hpi.Y)
+                linePen.Color = Color.Red
+                pic.DrawLine(linePen, middleX, middleY, hpi.X, hpi.Y)
             Else
-                penGround.Color = Color.Blue
-                pic.DrawLine(penGround, middleX, middleY, hpi.X, hpi.Y)
+                linePen.Color = Color.Blue
+                pic.DrawLine(linePen, middleX, middleY, hpi.X, hpi.Y)
             End If
         Next
-        penGround.Dispose()
+        linePen.Dispose()
         pic.Dispose()
         ' A new bitmap is created on each call and handed to the caller.
         Return b

@@ -256,8 +256,6 @@ Public Class StatViewCollection
       Dim cmdStats As VistaDBCommand
       Dim DR As VistaDBDataReader
 
-      Dim beginDateString As String
-      Dim endDateString As String
       Dim beginDate As DateTime
       Dim endDate As DateTime
       Dim whereString As String
@@ -266,23 +264,18 @@ Public Class StatViewCollection
       Dim sqlFrom As String
 
       ' A date whose year is before 1900 counts as no lower bound, so an unset date such as
-      ' DateTime.MinValue becomes 1900-01-01. Only beginDate reaches the query, through the
-      ' @beginDate parameter.
+      ' DateTime.MinValue becomes 1900-01-01. It reaches the query through the @beginDate
+      ' parameter.
       If svf.BeginDate.Year < 1900 Then
-         beginDateString = CStr(New DateTime(1900, 1, 1))
          beginDate = New DateTime(1900, 1, 1)
       Else
-         beginDateString = svf.BeginDate.ToShortDateString
          beginDate = svf.BeginDate
       End If
 
-      ' The same rule applies to the upper bound, which becomes 2100-01-01. The query reads
-      ' only endDate.
+      ' The same rule applies to the upper bound, which becomes 2100-01-01.
       If svf.EndDate.Year < 1900 Then
-         endDateString = CStr(New DateTime(2100, 1, 1))
          endDate = New DateTime(2100, 1, 1)
       Else
-         endDateString = svf.EndDate.ToShortDateString
          endDate = svf.EndDate
       End If
 
@@ -367,7 +360,7 @@ Public Class StatViewCollection
 
       'Sort the view when the stats are being gotten.
       If svf.SortString <> "" Then
-         mItems.Sort(New StatViewComparer(svf.SortString, CType(IIf(svf.SortAscending, ListSortDirection.Ascending, ListSortDirection.Descending), ListSortDirection), svf.GroupBy))
+         mItems.Sort(New StatViewComparer(svf.SortString, If(svf.SortAscending, ListSortDirection.Ascending, ListSortDirection.Descending), svf.GroupBy))
       End If
    End Sub
 
@@ -379,7 +372,6 @@ Public Class StatViewCollection
       mItems = New List(Of StatView)
       mTotalStat = New StatView
       Dim SV As StatView
-      Dim tsv As StatView
 
       While DR.Read
          SV = New StatView
@@ -500,8 +492,7 @@ Public Class StatViewCollection
             mItems.Add(SV)
 
             'Running total for total stat
-            tsv = mTotalStat
-            With tsv
+            With mTotalStat
                .G += SV.G
                .PA += SV.PA
                .BB += SV.BB
@@ -562,8 +553,7 @@ Public Class StatViewCollection
       End While
 
       'We need to recalc rate stats from totals
-      tsv = mTotalStat
-      With tsv
+      With mTotalStat
          .AB = CheckNegativeValue(CInt(.PA) - CInt(.SAC) - CInt(.BB) - CInt(.HBP))
 
          .H = .Singles + .Doubles + .Triples + .HR

@@ -621,11 +621,10 @@ Partial Public Class frmGameStats
         ' aborts one. The comparisons use the exact text, so changing the caption in one place but
         ' not the others ends in the error branch.
         If btnAddHitPlacementItem.Text = "Add Hit" Then
-            ' Fly ball when rdFlyBall is checked, ground ball otherwise. IIf returns Object, hence
-            ' the CType back to the enum.
-            HitPlacementControl1.AddItemStart(CType(IIf(rdFlyBall.Checked, _
+            ' Fly ball when rdFlyBall is checked, ground ball otherwise.
+            HitPlacementControl1.AddItemStart(If(rdFlyBall.Checked, _
                    HitPlacementItem.HitPlacementType.FlyBall, _
-                   HitPlacementItem.HitPlacementType.GroundBall), HitPlacementItem.HitPlacementType))
+                   HitPlacementItem.HitPlacementType.GroundBall))
             btnAddHitPlacementItem.Text = "Cancel"
         ElseIf btnAddHitPlacementItem.Text = "Cancel" Then
             HitPlacementControl1.AddItemCancel()
