@@ -101,8 +101,8 @@ Public Class frmOptions
                     logCol.IncludeCurrentDB = Me.chkIncludeDB.Checked
                     ' Only log files that exist are added, so a missing log does not stop the
                     ' collection.
-                    If IO.File.Exists(COMMON_APP_PATH & "\BSMApp.log") Then
-                        logCol.FilesToProcess.Add(COMMON_APP_PATH & "\BSMApp.log")
+                    If IO.File.Exists(COMMON_APP_PATH & "\" & LOG_FILE_NAME) Then
+                        logCol.FilesToProcess.Add(COMMON_APP_PATH & "\" & LOG_FILE_NAME)
                     End If
 
                     If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\install.log") Then

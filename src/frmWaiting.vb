@@ -1,7 +1,7 @@
 Imports System.Threading
 
 Public Class frmWaiting
-    Private m_MethodToCall As ThreadStart
+    Private mMethodToCall As ThreadStart
     Private mReadyToStop As Boolean = False
     ''' <summary>
     ''' Show() at the end raises Load, which starts the work.
@@ -9,7 +9,7 @@ Public Class frmWaiting
     Public Sub New(ByVal methodToCall As ThreadStart, ByVal formHeader As String, ByVal description As String)
         MyBase.New()
         InitializeComponent()
-        m_MethodToCall = methodToCall
+        mMethodToCall = methodToCall
         Me.Text = formHeader
         lblWaitText.Text = description
         Show()
@@ -20,13 +20,13 @@ Public Class frmWaiting
     ''' stays responsive while it works.
     ''' </summary>
     Private Sub frmWaiting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim thread2 As New System.Threading.Thread(AddressOf UpdateProgressBarValue)
-        thread2.Start()
-        Dim t As New Thread(Sub()
-                                m_MethodToCall()
-                                mReadyToStop = True
-                            End Sub)
-        t.Start()
+        Dim progressThread As New System.Threading.Thread(AddressOf UpdateProgressBarValue)
+        progressThread.Start()
+        Dim workThread As New Thread(Sub()
+                                         mMethodToCall()
+                                         mReadyToStop = True
+                                     End Sub)
+        workThread.Start()
     End Sub
     Private Sub UpdateProgressBarValue()
         ' The bar and the form belong to the UI thread, so they are changed through Invoke. The bar
