@@ -595,16 +595,15 @@ Public Class Stat
     End Property
     Public Property GameID() As Integer
         Get
-            ' Returns -1 while the key is unset. The column name differs only in case from the one
-            ' read below, and DataRow column lookup ignores case here.
-            If IsDBNull(mDataRow("st_Game_id")) Then
+            ' Returns -1 while the key is unset.
+            If IsDBNull(mDataRow("st_game_id")) Then
                 Return -1
             Else
                 Return CInt(mDataRow("st_game_id"))
             End If
         End Get
         Set(ByVal value As Integer)
-            mDataRow("st_Game_id") = value
+            mDataRow("st_game_id") = value
         End Set
     End Property
     ''' <summary>
@@ -621,14 +620,14 @@ Public Class Stat
     Public Property PlayerID() As Integer
         Get
             ' Returns -1 while the key is unset, just as GameID does.
-            If IsDBNull(mDataRow("st_Player_id")) Then
+            If IsDBNull(mDataRow("st_player_id")) Then
                 Return -1
             Else
                 Return CInt(mDataRow("st_player_id"))
             End If
         End Get
         Set(ByVal value As Integer)
-            mDataRow("st_Player_id") = value
+            mDataRow("st_player_id") = value
         End Set
     End Property
 
