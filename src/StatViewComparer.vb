@@ -44,10 +44,10 @@ Public Class StatViewComparer
     End Sub
 
     ''' <summary>
-    ''' Orders two rows by the field they are grouped by rather than by a statistic. Compare only
-    ''' calls this once both rows have the same SortOrder.
+    ''' Tells whether x comes before y by the field they are grouped by rather than by a
+    ''' statistic. Compare only calls this once both rows have the same SortOrder.
     ''' </summary>
-    Private Function CompareDisplayField(ByVal x As StatView, ByVal y As StatView) As Integer
+    Private Function CompareDisplayField(ByVal x As StatView, ByVal y As StatView) As Boolean
 
         If mDirection = ListSortDirection.Ascending Then
 
