@@ -99,7 +99,9 @@ Public Class HitPlacementControl
             If (foundItem Is Nothing) Then
                 Return
             End If
-            ToolTip1.Show(foundItem.PlayerName, Me, New Point(e.X + 10, e.Y), 3000)
+            If (Not foundItem Is Nothing) Then
+                ToolTip1.Show(foundItem.PlayerName, Me, New Point(e.X + 10, e.Y), 3000)
+            End If
         End If
 
     End Sub

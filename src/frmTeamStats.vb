@@ -89,6 +89,8 @@ Partial Public Class frmTeamStats
     ''' filter. All three grids share the one collection.
     ''' </summary>
     Private Sub RefreshData()
+        mStats = Nothing
+
         mStats = New StatViewCollection(DBConnection)
         ' Asks the collection to add a totals row after the grouped rows, for the grids to show.
         mStats.ShowTotalRow = True
